@@ -7,6 +7,7 @@ Public Class Form19
     End Sub
 
     Private Sub Form19_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        AdaptBindings(Me)
         Me.AWTGG25nkvbfTableAdapter.Fill(Me.CVSVKDataSet.AWTGG25nkvbf)
         Me.FvhjbfhTableAdapter.Fill(Me.CVSVKDataSet.fvhjbfh)
         Me.SdbfgtTableAdapter.Fill(Me.CVSVKDataSet.sdbfgt)

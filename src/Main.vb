@@ -1,6 +1,8 @@
 Public Class Main
 
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AdaptBindings(Me)
+        FollowParent(BwowtBindingSource)
         Me.BwowtTableAdapter.Fill(Me.CVSVKDataSet.bwowt)
         Me.AWTGG25nkvbfTableAdapter.Fill(Me.CVSVKDataSet.AWTGG25nkvbf)
         Me.PictureBox1.Image = My.Resources.Resources.VFIecds

@@ -1,5 +1,26 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class TestAthent
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1979,4 +2000,152 @@ Partial Class TestAthent
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents BOCDBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CVSVKDataSet As OnlineGPATSoft.CVSVKDataSet
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents DsvbsbgTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VCFSBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents VfvfTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E3gefvTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VeggvdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TehbfdvTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BqetbdfTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EbeqgdvTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EgdvxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DidhvidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EbbdneTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VevieTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BteidbjTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VndoveTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BaeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VbegeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NtwndfTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents txtPK4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPK3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPK2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPK1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox35 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox36 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox37 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox38 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox39 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox77 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox80 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox71 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox72 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox73 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox74 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox75 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox76 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox78 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox79 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox32 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox33 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox34 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox27 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox29 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox28 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox61 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox62 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox63 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox64 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox65 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox66 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox67 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox68 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox69 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox70 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox57 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox60 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox51 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox52 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox53 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox54 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox55 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox56 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox58 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox59 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox26 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ComboBox12 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Dhek78bnIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GPT1257jwpsenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BHLIfe5nkTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CategoryTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CiebiTDFkrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Jlbli546khbhiTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DrugNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Bfj26elfnTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Bvoof164TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Bfegf36TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DnkbgTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BjdbfjdfTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BfvvfhTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BjcbjbfjTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents JdbjfbsdjfTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BjvbjbfdjgTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CvcdvhTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BdvdshvhTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GffdgfdgTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtSK3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSK2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSK1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSK4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPKM1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPKM4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPKM2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPKM3 As System.Windows.Forms.TextBox
+    Friend WithEvents BOCDTableAdapter As OnlineGPATSoft.CVSVKDataSetTableAdapters.BOCDTableAdapter
+    Friend WithEvents TableAdapterManager As OnlineGPATSoft.CVSVKDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents VCFSTableAdapter As OnlineGPATSoft.CVSVKDataSetTableAdapters.VCFSTableAdapter
+    Friend WithEvents GPT1257jwpsenTableAdapter As OnlineGPATSoft.CVSVKDataSetTableAdapters.GPT1257jwpsenTableAdapter
 End Class

@@ -2217,7 +2217,7 @@ Partial Class TestPActivation
         Me.ComboBox9.FormattingEnabled = True
         Me.ComboBox9.Location = New System.Drawing.Point(164, 138)
         Me.ComboBox9.Name = "ComboBox9"
-        Me.ComboBox9.Size = New System.Drawing.Size(17, 21)
+        Me.ComboBox9.Size = New System.Drawing.Size(25, 21)
         Me.ComboBox9.TabIndex = 133
         Me.ComboBox9.ValueMember = "cnelfcveo516d"
         '

@@ -1,0 +1,43 @@
+''' <summary>
+''' Makes data binding work under Mono as the forms expect it to work.
+''' </summary>
+Friend Module BoundControls
+
+    ''' <summary>
+    ''' The forms edit their rows by setting the text of bound controls. Under Mono a binding writes
+    ''' that text back to its row only when it updates on every change: moving the position,
+    ''' Validate and EndEdit leave the row as it was. Mono also fails to show a missing picture
+    ''' unless its binding has a picture to show instead.
+    ''' </summary>
+    Friend Sub AdaptBindings(ByVal parent As Control)
+        For Each control As Control In parent.Controls
+            For Each binding As Binding In control.DataBindings
+                binding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                If binding.PropertyName = "Image" Then
+                    binding.NullValue = New Bitmap(1, 1)
+                End If
+            Next
+            AdaptBindings(control)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a list bound to a relation neither follows the parent's current row nor works
+    ''' when the parent is empty as it is made; this binds the child table instead and keeps it
+    ''' filtered to the rows of the parent's current row.
+    ''' </summary>
+    Friend Sub FollowParent(ByVal child As BindingSource)
+        Dim parent = CType(child.DataSource, BindingSource)
+        ' Mono may have dropped the child's DataMember; the parent table has one relation.
+        Dim relation = CType(parent.DataSource, DataSet).Tables(parent.DataMember).ChildRelations(0)
+        Dim parentColumn = relation.ParentColumns(0).ColumnName
+        Dim filter = Sub()
+                         Dim row = TryCast(parent.Current, DataRowView)
+                         child.Filter = relation.ChildColumns(0).ColumnName & If(row Is Nothing, " IS NULL AND 1 = 0", " = '" & CStr(row(parentColumn)) & "'")
+                     End Sub
+        child.DataMember = ""
+        child.DataSource = relation.ChildTable
+        filter()
+        AddHandler parent.CurrentChanged, Sub() filter()
+    End Sub
+End Module
