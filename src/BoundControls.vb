@@ -7,7 +7,9 @@ Friend Module BoundControls
     ''' The forms edit their rows by setting the text of bound controls. Under Mono a binding writes
     ''' that text back to its row only when it updates on every change: moving the position,
     ''' Validate and EndEdit leave the row as it was. Mono also fails to show a missing picture
-    ''' unless its binding has a picture to show instead.
+    ''' unless its binding has a picture to show instead, leaves AddNew's new row off the
+    ''' position that the bound controls edit, and leaves the text of the last row in the bound
+    ''' controls when their list is emptied.
     ''' </summary>
     Friend Sub AdaptBindings(ByVal parent As Control)
         For Each control As Control In parent.Controls
@@ -16,6 +18,17 @@ Friend Module BoundControls
                 If binding.PropertyName = "Image" Then
                     binding.NullValue = New Bitmap(1, 1)
                 End If
+                Dim source = CType(binding.DataSource, BindingSource)
+                Dim bound = binding
+                AddHandler source.ListChanged,
+                    Sub(sender, e)
+                        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+                            source.Position = e.NewIndex
+                        End If
+                        If source.Count = 0 AndAlso bound.PropertyName = "Text" Then
+                            bound.Control.Text = ""
+                        End If
+                    End Sub
             Next
             AdaptBindings(control)
         Next

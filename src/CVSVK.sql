@@ -13,13 +13,14 @@ INSERT INTO AWTGG25nkvbf (BAIff, cnelfcveo516d, dkeif648erm)
 WITH RECURSIVE paper(n) AS (SELECT 1 UNION ALL SELECT n + 1 FROM paper WHERE n < 20)
 SELECT n, CASE WHEN n = 1 THEN '2' ELSE '1' END, 'Mock test ' || n FROM paper;
 
--- 124 questions a paper; every tenth one is an assertion and reason question (layout "5").
-INSERT INTO bwowt (vwh18tg, BAIff, vfvevge, VCVDs, bgehbc, egvfd, vadvog36e, DCTsdwgi, egfvds, tjhhjffbfdb, bwnpwn, FFDf, tbevfd, ffti, netwb)
+-- 124 questions a paper; every tenth one is an assertion and reason question (layout "5"),
+-- whose assertion is egvfd and whose reason is the question text bwbt165d.
+INSERT INTO bwowt (vwh18tg, BAIff, vfvevge, VCVDs, bwbt165d, egvfd, vadvog36e, DCTsdwgi, egfvds, tjhhjffbfdb, bwnpwn, FFDf, tbevfd, ffti, netwb)
 WITH RECURSIVE question(id) AS (SELECT 1 UNION ALL SELECT id + 1 FROM question WHERE id < 2480)
 SELECT id, (id - 1) / 124 + 1, (id - 1) % 124 + 1,
        CASE WHEN id % 10 = 0 THEN '5' ELSE '1' END,
-       'Question ' || ((id - 1) % 124 + 1) || ' of mock test ' || ((id - 1) / 124 + 1),
-       CASE WHEN id % 10 = 0 THEN 'Reason of question ' || ((id - 1) % 124 + 1) END,
+       CASE WHEN id % 10 = 0 THEN 'Reason' ELSE 'Question' END || ' ' || ((id - 1) % 124 + 1) || ' of mock test ' || ((id - 1) / 124 + 1),
+       CASE WHEN id % 10 = 0 THEN 'Assertion ' || ((id - 1) % 124 + 1) || ' of mock test ' || ((id - 1) / 124 + 1) END,
        'Option A', 'Option B', 'Option C', 'Option D',
        (id - 1) % 4 + 1, '0', '0', '0', ((id - 1) % 124 + 1) * 10
 FROM question;

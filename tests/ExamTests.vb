@@ -27,4 +27,85 @@ Public Class ExamTests
         Assert.True(Forms.Form4.Visible)
         Assert.False(instructions.Visible)
     End Sub
+    ''' <summary>Takes the current paper: questions 1 and 2 right, 3 wrong, 4 marked, the rest blank.</summary>
+    Private Sub TakeTheExam()
+        Dim instructions = Forms.Main
+        instructions.Show()
+        For stepNumber = 1 To 3
+            instructions.Button3.PerformClick()
+        Next
+        instructions.Button1.PerformClick()
+        Dim exam = Forms.Form4
+        Assert.Equal("Qn 1 of 124", exam.lblQnNo.Text)
+        Assert.Equal("Question 1 of mock test 1", exam.Label10.Text)
+        exam.RadioButton1.Checked = True
+        exam.Button2.PerformClick()
+        exam.RadioButton3.Checked = True
+        exam.Button1.PerformClick()
+        Assert.False(exam.RadioButton3.Checked)
+        exam.RadioButton2.Checked = True
+        exam.Button2.PerformClick()
+        exam.RadioButton1.Checked = True
+        exam.Button2.PerformClick()
+        exam.CheckBox1.Checked = True
+        exam.Button7.PerformClick()
+        Assert.Equal("Qn 3 of 124", exam.lblQnNo.Text)
+        Assert.True(exam.RadioButton1.Checked)
+        exam.Button3.PerformClick()
+        Assert.True(exam.IsDisposed)
+        Assert.True(Forms.Form19.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ExamSavesTheAnswersAndTheReviewMark()
+        TakeTheExam()
+        Dim answers = "SELECT group_concat(FFDf || ':' || tbevfd || ':' || netwb, ' ') FROM (SELECT * FROM bwowt WHERE BAIff = '1' AND CAST(vfvevge AS INTEGER) <= 5 ORDER BY rowid)"
+        Assert.Equal("1:Option A:10 2:Option B:20 1:Option A:30 0:0:43 0:0:50", Query(answers))
+    End Sub
+
+    <Fact>
+    Public Sub ExamShowsTheAssertionAndReasonLayout()
+        Forms.Main.Show()
+        Forms.Main.Button1.Show()
+        Forms.Main.Button1.PerformClick()
+        Dim exam = Forms.Form4
+        For question = 1 To 9
+            exam.Button2.PerformClick()
+        Next
+        Assert.Equal("Qn 10 of 124", exam.lblQnNo.Text)
+        Assert.True(exam.Panel5.Visible)
+        Assert.False(exam.Label10.Visible)
+        Assert.Equal("Assertion 10 of mock test 1", exam.Label25.Text)
+        Assert.Equal("Reason 10 of mock test 1", exam.Label26.Text)
+        exam.Button2.PerformClick()
+        Assert.False(exam.Panel5.Visible)
+        Assert.True(exam.Label10.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ScoreCardMarksThePaperAndMovesTheStatesOn()
+        TakeTheExam()
+        Dim scoreCard = Forms.Form19
+        scoreCard.Button1.PerformClick()
+        Pump(3)
+        Assert.Equal({"8", "-1", "7"}, {scoreCard.lblPositiveMarks.Text, scoreCard.lblNegMarks.Text, scoreCard.lblNetMarks.Text})
+        Assert.Equal("8|-1|7", Query("SELECT vneq36d || '|' || fqeoeg || '|' || geonvo FROM sdbfgt"))
+        Assert.Equal(124L, Query("SELECT count(*) FROM fvhjbfh"))
+        Dim results = "SELECT group_concat(CDvbve || ':' || Password || ':' || ifnull(wtgomgwg, '') || ':' || ifnull(efo5153gf, '') || ':' || VSVhv, ' ') FROM (SELECT * FROM fvhjbfh ORDER BY rowid LIMIT 4)"
+        Assert.Equal("1:Option A:4:0:0 2:Option B:4:0:0 3:Option A:0:-1:0 4:0:::3", Query(results))
+        Assert.Equal("3", Query("SELECT cnelfcveo516d FROM AWTGG25nkvbf WHERE BAIff = '1'"))
+        Assert.Equal("2", Query("SELECT cnelfcveo516d FROM AWTGG25nkvbf WHERE BAIff = '2'"))
+        Assert.Equal("0:0:40", Query("SELECT FFDf || ':' || tbevfd || ':' || netwb FROM bwowt WHERE vwh18tg = '4'"))
+    End Sub
+
+    <Fact>
+    Public Sub StartWithEveryPaperDoneSaysSoAndOpensNothing()
+        Execute("UPDATE AWTGG25nkvbf SET cnelfcveo516d = '3'")
+        Dim instructions = Forms.Main
+        instructions.Show()
+        instructions.Button1.Show()
+        Assert.Equal("You have completed all the 20 mock tests. If you want to revise you can check each paper at solutions.", Message(Sub() instructions.Button1.PerformClick()))
+        Assert.True(instructions.Visible)
+        Assert.DoesNotContain(Application.OpenForms.OfType(Of Form)(), Function(form) TypeOf form Is OnlineGPATSoft.Form4)
+    End Sub
 End Class
