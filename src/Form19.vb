@@ -60,7 +60,8 @@ Public Class Form19
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-
+        TestPActivation.Show()
+        TestPActivation.ShowPanel(TestPActivation.Panel9)
     End Sub
     Dim timeLeft As Integer
 
@@ -101,8 +102,11 @@ Public Class Form19
 
             Me.AWTGG25nkvbfTableAdapter.Fill(Me.CVSVKDataSet.AWTGG25nkvbf)
             ComboBox3.Text = Obj
-            Me.AWTGG25nkvbfBindingSource.MoveNext()
-            Cnelfcveo516dTextBox.Text = "2"
+            ' The last paper has no next one to make current.
+            If Me.AWTGG25nkvbfBindingSource.Position < Me.AWTGG25nkvbfBindingSource.Count - 1 Then
+                Me.AWTGG25nkvbfBindingSource.MoveNext()
+                Cnelfcveo516dTextBox.Text = "2"
+            End If
 
 
             Me.Validate()

@@ -28,7 +28,7 @@ Public Class ExamTests
         Assert.False(instructions.Visible)
     End Sub
     ''' <summary>Takes the current paper: questions 1 and 2 right, 3 wrong, 4 marked, the rest blank.</summary>
-    Private Sub TakeTheExam()
+    Private Sub TakeTheExam(Optional ByVal paper As Integer = 1)
         Dim instructions = Forms.Main
         instructions.Show()
         For stepNumber = 1 To 3
@@ -37,7 +37,7 @@ Public Class ExamTests
         instructions.Button1.PerformClick()
         Dim exam = Forms.Form4
         Assert.Equal("Qn 1 of 124", exam.lblQnNo.Text)
-        Assert.Equal("Question 1 of mock test 1", exam.Label10.Text)
+        Assert.Equal("Question 1 of mock test " & paper, exam.Label10.Text)
         exam.RadioButton1.Checked = True
         exam.Button2.PerformClick()
         exam.RadioButton3.Checked = True
@@ -107,5 +107,30 @@ Public Class ExamTests
         Assert.Equal("You have completed all the 20 mock tests. If you want to revise you can check each paper at solutions.", Message(Sub() instructions.Button1.PerformClick()))
         Assert.True(instructions.Visible)
         Assert.DoesNotContain(Application.OpenForms.OfType(Of Form)(), Function(form) TypeOf form Is OnlineGPATSoft.Form4)
+    End Sub
+
+    <Fact>
+    Public Sub LastPaperIsClosedWithoutMakingAnotherCurrent()
+        Execute("UPDATE AWTGG25nkvbf SET cnelfcveo516d = CASE WHEN BAIff = '20' THEN '2' ELSE '3' END")
+        TakeTheExam(20)
+        Forms.Form19.Button1.PerformClick()
+        Pump(3)
+        Assert.Equal("7", Forms.Form19.lblNetMarks.Text)
+        Assert.Equal(0L, Query("SELECT count(*) FROM AWTGG25nkvbf WHERE cnelfcveo516d <> '3'"))
+    End Sub
+
+    <Fact>
+    Public Sub ScoreCardOpensHomeAndThePurchaseChoices()
+        TakeTheExam()
+        Dim scoreCard = Forms.Form19
+        Assert.False(scoreCard.Panel1.Visible)
+        scoreCard.Button1.PerformClick()
+        Pump(3)
+        scoreCard.Button2.PerformClick()
+        Assert.True(Forms.Form9.Visible)
+        scoreCard.Button5.PerformClick()
+        Assert.True(Forms.TestPActivation.Visible)
+        Assert.True(Forms.TestPActivation.Panel9.Visible)
+        Assert.False(Forms.TestPActivation.Panel8.Visible)
     End Sub
 End Class
