@@ -34,21 +34,17 @@ Namespace CVSVKDataSetTableAdapters
         End Function
 
         Public Function Fill(ByVal dataTable As DataTable) As Integer
-            Return FillWhere(dataTable, Nothing, Nothing)
+            Return FillWith(dataTable, "SELECT * FROM " & tableName & " ORDER BY rowid", Nothing)
         End Function
 
-        ''' <summary>Fills the rows whose column holds the value, in the order they were stored.</summary>
-        Protected Function FillWhere(ByVal dataTable As DataTable, ByVal column As String, ByVal value As Object) As Integer
+        ''' <summary>Fills the rows the query selects, given @value.</summary>
+        Protected Function FillWith(ByVal dataTable As DataTable, ByVal query As String, ByVal value As Object) As Integer
             If ClearBeforeFill Then
                 dataTable.Clear()
             End If
             Using connection = Open(), command = connection.CreateCommand()
-                command.CommandText = "SELECT * FROM " & tableName
-                If column IsNot Nothing Then
-                    command.CommandText &= " WHERE " & column & " = @value"
-                    command.Parameters.AddWithValue("@value", value)
-                End If
-                command.CommandText &= " ORDER BY rowid"
+                command.CommandText = query
+                command.Parameters.AddWithValue("@value", value)
                 Using adapter As New SqliteDataAdapter(command)
                     Return adapter.Fill(dataTable)
                 End Using
@@ -89,7 +85,7 @@ Namespace CVSVKDataSetTableAdapters
 
         ''' <summary>The papers in one state: "1" not taken, "2" the current one, "3" done.</summary>
         Public Function FillBy(ByVal dataTable As DataTable, ByVal state As String) As Integer
-            Return FillWhere(dataTable, "cnelfcveo516d", state)
+            Return FillWith(dataTable, "SELECT * FROM AWTGG25nkvbf WHERE cnelfcveo516d = @value ORDER BY rowid", state)
         End Function
     End Class
 
@@ -102,7 +98,7 @@ Namespace CVSVKDataSetTableAdapters
 
         ''' <summary>The questions of one paper.</summary>
         Public Function FillBy(ByVal dataTable As DataTable, ByVal paper As Integer) As Integer
-            Return FillWhere(dataTable, "BAIff", paper)
+            Return FillWith(dataTable, "SELECT * FROM bwowt WHERE BAIff = @value ORDER BY rowid", paper)
         End Function
     End Class
 
@@ -112,6 +108,11 @@ Namespace CVSVKDataSetTableAdapters
         Public Sub New()
             MyBase.New("fvhjbfh")
         End Sub
+
+        ''' <summary>The results of one paper, in the order of its questions.</summary>
+        Public Function FillBy(ByVal dataTable As DataTable, ByVal paper As Integer) As Integer
+            Return FillWith(dataTable, "SELECT fvhjbfh.* FROM fvhjbfh JOIN bwowt ON CDvbve = vwh18tg WHERE bwowt.BAIff = @value ORDER BY bwowt.rowid", paper)
+        End Function
     End Class
 
     Public Class sdbfgtTableAdapter

@@ -7,7 +7,34 @@ Partial Public Class Form34
     ''' Fills the review display from the hidden bound text boxes of the current row. It runs again
     ''' after every move, so each branch must reset anything an earlier question may have set.
     ''' </summary>
-    Private Sub ComboBox4_GotFocus(sender As Object, e As EventArgs)
+    Private Sub Form34_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        AdaptBindings(Me)
+        FollowParent(BwowtBindingSource)
+        ' ComboBox8 lists the finished papers.
+        Me.AWTGG25nkvbfTableAdapter.FillBy(Me.CVSVKDataSet.AWTGG25nkvbf, "3")
+        Me.BOCDTableAdapter.Fill(Me.CVSVKDataSet.BOCD)
+        Me.VCFSTableAdapter.Fill(Me.CVSVKDataSet.VCFS)
+        Panel11.BringToFront()
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        If ComboBox8.SelectedValue Is Nothing Then
+            MsgBox("No mock test is finished yet.")
+            Return
+        End If
+        Me.BwowtTableAdapter.FillBy(Me.CVSVKDataSet.bwowt, Integer.Parse(ComboBox8.SelectedValue))
+        Me.FvhjbfhTableAdapter.FillBy(Me.CVSVKDataSet.fvhjbfh, Integer.Parse(ComboBox8.SelectedValue))
+        Panel11.Hide()
+        ComboBox4.Focus()
+        lblQnNo.Text = VfvevgeTextBox.Text
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        TestPActivation.Show()
+        TestPActivation.ShowPanel(TestPActivation.Panel9)
+    End Sub
+
+    Private Sub ComboBox4_GotFocus(sender As Object, e As EventArgs) Handles ComboBox4.GotFocus
         ComboBox3.Text = WvmgteTextBox.Text   'hidden text box holding the option id is assigned to combobox3 so that the image assigned to it can come in picture box
         Label37.Text = VfvevgeTextBox.Text    'hidden text box to hold question number(VfvevgeTextBox.Text is assigned to label37 (to repeat that on printout)
         Label6.Text = BgehbcTextBox.Text
@@ -100,14 +127,14 @@ Partial Public Class Form34
         End If
 
         'THIS IS FOR GIVING USER THE COMMENT ABOUT REVIEW OF QUESTION 
-        If GebwjwTextBox.Text = "3" Then    'GebwjwTextBox hidden textbox holding the review status of the question
+        If VSVhvTextBox.Text = "3" Then    'VSVhvTextBox hidden textbox holding the review status of the question, as Form19 writes it
             ' The "5" check below must stay after this If/Else, because otherwise the Else branch
             ' would overwrite its message.
             Label38.Text = "You have marked the question for review later but not answered at last"
         Else
             Label38.Text = "You have not marked the question for any review "
         End If
-        If GebwjwTextBox.Text = "5" Then    'GebwjwTextBox hidden textbox holding the review status of the question
+        If VSVhvTextBox.Text = "5" Then    'VSVhvTextBox hidden textbox holding the review status of the question, as Form19 writes it
             Label38.Text = "You have answered the question and marked for review later"
         End If
 
@@ -139,7 +166,7 @@ Partial Public Class Form34
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)       'THIS BUTTON IS CLICKED TO MOVE TO THE NEXT QUESTION
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click       'THIS BUTTON IS CLICKED TO MOVE TO THE NEXT QUESTION
         ' Each source stops at its own last row, so the two stay paired only while both lists have
         ' the same length.
         FvhjbfhBindingSource.MoveNext()     'IT MOVES BOTH QUESTIONID AND OPTION ID TABLE BINDING SOURCE 
@@ -150,7 +177,7 @@ Partial Public Class Form34
         lblQnNo.Text = VfvevgeTextBox.Text
     End Sub
 
-    Private Sub Button7_Click(sender As Object, e As EventArgs)  'THIS BUTTON IS CLICKED TO MOVE TO THE PREVIOUS QUESTION
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click  'THIS BUTTON IS CLICKED TO MOVE TO THE PREVIOUS QUESTION
         ' Each source stops at its own first row, so the pairing holds only while both positions
         ' match.
         FvhjbfhBindingSource.MovePrevious() 'IT MOVES BOTH QUESTIONID AND OPTION ID TABLE BINDING SOURCE

@@ -27,35 +27,6 @@ Public Class ExamTests
         Assert.True(Forms.Form4.Visible)
         Assert.False(instructions.Visible)
     End Sub
-    ''' <summary>Takes the current paper: questions 1 and 2 right, 3 wrong, 4 marked, the rest blank.</summary>
-    Private Sub TakeTheExam(Optional ByVal paper As Integer = 1)
-        Dim instructions = Forms.Main
-        instructions.Show()
-        For stepNumber = 1 To 3
-            instructions.Button3.PerformClick()
-        Next
-        instructions.Button1.PerformClick()
-        Dim exam = Forms.Form4
-        Assert.Equal("Qn 1 of 124", exam.lblQnNo.Text)
-        Assert.Equal("Question 1 of mock test " & paper, exam.Label10.Text)
-        exam.RadioButton1.Checked = True
-        exam.Button2.PerformClick()
-        exam.RadioButton3.Checked = True
-        exam.Button1.PerformClick()
-        Assert.False(exam.RadioButton3.Checked)
-        exam.RadioButton2.Checked = True
-        exam.Button2.PerformClick()
-        exam.RadioButton1.Checked = True
-        exam.Button2.PerformClick()
-        exam.CheckBox1.Checked = True
-        exam.Button7.PerformClick()
-        Assert.Equal("Qn 3 of 124", exam.lblQnNo.Text)
-        Assert.True(exam.RadioButton1.Checked)
-        exam.Button3.PerformClick()
-        Assert.True(exam.IsDisposed)
-        Assert.True(Forms.Form19.Visible)
-    End Sub
-
     <Fact>
     Public Sub ExamSavesTheAnswersAndTheReviewMark()
         TakeTheExam()

@@ -63,6 +63,42 @@ Public MustInherit Class FormTest
         End Using
     End Sub
 
+    ''' <summary>Takes the current paper: questions 1 and 2 right, 3 wrong, 4 marked, the rest blank.</summary>
+    Protected Sub TakeTheExam(Optional ByVal paper As Integer = 1)
+        Dim instructions = Forms.Main
+        instructions.Show()
+        For stepNumber = 1 To 3
+            instructions.Button3.PerformClick()
+        Next
+        instructions.Button1.PerformClick()
+        Dim exam = Forms.Form4
+        Assert.Equal("Qn 1 of 124", exam.lblQnNo.Text)
+        Assert.Equal("Question 1 of mock test " & paper, exam.Label10.Text)
+        exam.RadioButton1.Checked = True
+        exam.Button2.PerformClick()
+        exam.RadioButton3.Checked = True
+        exam.Button1.PerformClick()
+        Assert.False(exam.RadioButton3.Checked)
+        exam.RadioButton2.Checked = True
+        exam.Button2.PerformClick()
+        exam.RadioButton1.Checked = True
+        exam.Button2.PerformClick()
+        exam.CheckBox1.Checked = True
+        exam.Button7.PerformClick()
+        Assert.Equal("Qn 3 of 124", exam.lblQnNo.Text)
+        Assert.True(exam.RadioButton1.Checked)
+        exam.Button3.PerformClick()
+        Assert.True(exam.IsDisposed)
+        Assert.True(Forms.Form19.Visible)
+    End Sub
+
+    ''' <summary>Takes the current paper as TakeTheExam does and views its score card.</summary>
+    Protected Sub ScoreTheExam()
+        TakeTheExam()
+        Forms.Form19.Button1.PerformClick()
+        Pump(3)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each form In Application.OpenForms.OfType(Of Form)().ToList()
             form.Close()

@@ -1,0 +1,54 @@
+Public Class KeyTests
+    Inherits FormTest
+
+    <Fact>
+    Public Sub KeyOfThePaperJustFinishedShowsEachQuestionsResult()
+        ScoreTheExam()
+        Forms.Form19.Button3.PerformClick()
+        Dim key = Forms.biebDVvie
+        Assert.True(key.Visible)
+        Assert.True(key.Panel11.Visible)
+        key.Button4.PerformClick()
+        Assert.True(key.Label1.Visible)
+        Pump(3)
+        Assert.False(key.Panel11.Visible)
+        Assert.Equal("1", key.lblQnNo.Text)
+        Assert.Equal("Option A", key.TextBox2.Text)
+        Assert.Equal("Option A", key.Label35.Text)
+        Assert.Equal("RIGHT", key.lblAnsStatus.Text)
+        key.Button1.PerformClick()
+        key.Button1.PerformClick()
+        Assert.Equal("3", key.lblQnNo.Text)
+        Assert.Equal("Option C", key.TextBox2.Text)
+        Assert.Equal("WRONG", key.lblAnsStatus.Text)
+        key.Button1.PerformClick()
+        Assert.Equal(" Not attempted", key.Label35.Text)
+        Assert.Equal("Not attempted", key.lblAnsStatus.Text)
+        Assert.Equal("You have marked the question for review later but not answered at last", key.Label38.Text)
+        key.Button7.PerformClick()
+        Assert.Equal("You have not marked the question for any review ", key.Label38.Text)
+    End Sub
+
+    <Fact>
+    Public Sub KeyOfAChosenPaperShowsTheReviewRemark()
+        ScoreTheExam()
+        Forms.Form9.Show()
+        Forms.Form9.Button2.PerformClick()
+        Dim key = Forms.Form34
+        Assert.Equal({"Mock test 1"}, key.ComboBox8.Items.Cast(Of DataRowView)().Select(Function(row) CStr(row("dkeif648erm"))))
+        key.Button4.PerformClick()
+        Assert.False(key.Panel11.Visible)
+        Assert.Equal("1", key.lblQnNo.Text)
+        Assert.Equal("RIGHT", key.lblAnsStatus.Text)
+        For question = 2 To 4
+            key.Button2.Focus()
+            key.Button2.PerformClick()
+        Next
+        Assert.Equal("4", key.lblQnNo.Text)
+        Assert.Equal("You have marked the question for review later but not answered at last", key.Label38.Text)
+        Assert.Equal("Not attempted", key.lblAnsStatus.Text)
+        key.Button7.Focus()
+        key.Button7.PerformClick()
+        Assert.Equal("WRONG", key.lblAnsStatus.Text)
+    End Sub
+End Class
