@@ -542,7 +542,7 @@ Partial Class Form4
         'Label10
         '
         Me.Label10.AutoSize = True
-        Me.Label10.Location = New System.Drawing.Point(54, 173)
+        Me.Label10.Location = New System.Drawing.Point(54, 20)
         Me.Label10.Size = New System.Drawing.Size(56, 20)
         Me.Label10.TabIndex = 37
         Me.Label10.Text = ""
@@ -551,7 +551,7 @@ Partial Class Form4
         'RadioButton1
         '
         Me.RadioButton1.AutoSize = True
-        Me.RadioButton1.Location = New System.Drawing.Point(48, 20)
+        Me.RadioButton1.Location = New System.Drawing.Point(48, 50)
         Me.RadioButton1.Size = New System.Drawing.Size(106, 24)
         Me.RadioButton1.TabIndex = 38
         Me.RadioButton1.TabStop = True
@@ -561,7 +561,7 @@ Partial Class Form4
         'RadioButton2
         '
         Me.RadioButton2.AutoSize = True
-        Me.RadioButton2.Location = New System.Drawing.Point(48, 47)
+        Me.RadioButton2.Location = New System.Drawing.Point(48, 77)
         Me.RadioButton2.Size = New System.Drawing.Size(106, 24)
         Me.RadioButton2.TabIndex = 39
         Me.RadioButton2.TabStop = True
@@ -571,7 +571,7 @@ Partial Class Form4
         'RadioButton3
         '
         Me.RadioButton3.AutoSize = True
-        Me.RadioButton3.Location = New System.Drawing.Point(48, 74)
+        Me.RadioButton3.Location = New System.Drawing.Point(48, 104)
         Me.RadioButton3.Size = New System.Drawing.Size(106, 24)
         Me.RadioButton3.TabIndex = 40
         Me.RadioButton3.TabStop = True
@@ -581,7 +581,7 @@ Partial Class Form4
         'RadioButton4
         '
         Me.RadioButton4.AutoSize = True
-        Me.RadioButton4.Location = New System.Drawing.Point(48, 101)
+        Me.RadioButton4.Location = New System.Drawing.Point(48, 131)
         Me.RadioButton4.Size = New System.Drawing.Size(106, 24)
         Me.RadioButton4.TabIndex = 41
         Me.RadioButton4.TabStop = True
@@ -594,8 +594,8 @@ Partial Class Form4
         Me.Panel14.Controls.Add(Me.RadioButton2)
         Me.Panel14.Controls.Add(Me.RadioButton3)
         Me.Panel14.Controls.Add(Me.RadioButton4)
-        Me.Panel14.Location = New System.Drawing.Point(16, 205)
-        Me.Panel14.Size = New System.Drawing.Size(600, 125)
+        Me.Panel14.Location = New System.Drawing.Point(16, 160)
+        Me.Panel14.Size = New System.Drawing.Size(600, 165)
         Me.Panel14.TabIndex = 42
         Me.Panel14.Name = "Panel14"
         '
@@ -659,8 +659,8 @@ Partial Class Form4
         'Button7
         '
         Me.Button7.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button7.Location = New System.Drawing.Point(20, 425)
-        Me.Button7.Size = New System.Drawing.Size(141, 30)
+        Me.Button7.Location = New System.Drawing.Point(12, 425)
+        Me.Button7.Size = New System.Drawing.Size(120, 30)
         Me.Button7.TabIndex = 48
         Me.Button7.Text = "PREVIOUS"
         Me.Button7.UseVisualStyleBackColor = True
@@ -669,8 +669,8 @@ Partial Class Form4
         'Button2
         '
         Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.Location = New System.Drawing.Point(170, 425)
-        Me.Button2.Size = New System.Drawing.Size(141, 30)
+        Me.Button2.Location = New System.Drawing.Point(140, 425)
+        Me.Button2.Size = New System.Drawing.Size(120, 30)
         Me.Button2.TabIndex = 49
         Me.Button2.Text = "NEXT"
         Me.Button2.UseVisualStyleBackColor = True
@@ -679,8 +679,8 @@ Partial Class Form4
         'Button1
         '
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(320, 425)
-        Me.Button1.Size = New System.Drawing.Size(141, 30)
+        Me.Button1.Location = New System.Drawing.Point(268, 425)
+        Me.Button1.Size = New System.Drawing.Size(120, 30)
         Me.Button1.TabIndex = 50
         Me.Button1.Text = "Clear response"
         Me.Button1.UseVisualStyleBackColor = True
@@ -689,8 +689,8 @@ Partial Class Form4
         'Button3
         '
         Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button3.Location = New System.Drawing.Point(578, 425)
-        Me.Button3.Size = New System.Drawing.Size(141, 30)
+        Me.Button3.Location = New System.Drawing.Point(590, 425)
+        Me.Button3.Size = New System.Drawing.Size(120, 30)
         Me.Button3.TabIndex = 51
         Me.Button3.Text = "Submit"
         Me.Button3.UseVisualStyleBackColor = True
@@ -700,8 +700,8 @@ Partial Class Form4
         '
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox1.Location = New System.Drawing.Point(470, 430)
-        Me.CheckBox1.Size = New System.Drawing.Size(100, 20)
+        Me.CheckBox1.Location = New System.Drawing.Point(410, 430)
+        Me.CheckBox1.Size = New System.Drawing.Size(150, 20)
         Me.CheckBox1.TabIndex = 52
         Me.CheckBox1.Text = "Mark for review"
         Me.CheckBox1.UseVisualStyleBackColor = True

@@ -34,7 +34,17 @@ Public Class TestPActivation
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If Not TrialExpired() Then
             ShowPanel(Panel4)
+            ' The demo account (Panel22) shows first; Timer1 then brings up the log-in fields,
+            ' which lie over it.
+            Panel22.BringToFront()
+            Timer1.Interval = 3000
+            Timer1.Start()
         End If
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Stop()
+        Panel23.BringToFront()
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click

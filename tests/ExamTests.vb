@@ -104,4 +104,21 @@ Public Class ExamTests
         Assert.True(Forms.TestPActivation.Panel9.Visible)
         Assert.False(Forms.TestPActivation.Panel8.Visible)
     End Sub
+
+    <Fact>
+    Public Sub ExamIsSubmittedWhenTheTimeIsUp()
+        Forms.Main.Show()
+        Forms.Main.Button1.Show()
+        Forms.Main.Button1.PerformClick()
+        Dim exam = Forms.Form4
+        Assert.Equal("03:00:00", exam.lblTime.Text)
+        exam.RadioButton2.Checked = True
+        GetType(OnlineGPATSoft.Form4).GetField("timeLeft", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(exam, 2)
+        Pump(1.5)
+        Assert.Equal("00:00:01", exam.lblTime.Text)
+        Pump(1.5)
+        Assert.True(exam.IsDisposed)
+        Assert.True(Forms.Form19.Visible)
+        Assert.Equal("2", Query("SELECT FFDf FROM bwowt WHERE vwh18tg = '1'"))
+    End Sub
 End Class

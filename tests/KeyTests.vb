@@ -13,13 +13,13 @@ Public Class KeyTests
         Pump(3)
         Assert.False(key.Panel11.Visible)
         Assert.Equal("1", key.lblQnNo.Text)
-        Assert.Equal("Option A", key.TextBox2.Text)
+        Assert.Equal("Option A", key.TextBox1.Text)
         Assert.Equal("Option A", key.Label35.Text)
         Assert.Equal("RIGHT", key.lblAnsStatus.Text)
         key.Button1.PerformClick()
         key.Button1.PerformClick()
         Assert.Equal("3", key.lblQnNo.Text)
-        Assert.Equal("Option C", key.TextBox2.Text)
+        Assert.Equal("Option C", key.TextBox1.Text)
         Assert.Equal("WRONG", key.lblAnsStatus.Text)
         key.Button1.PerformClick()
         Assert.Equal(" Not attempted", key.Label35.Text)
@@ -50,5 +50,14 @@ Public Class KeyTests
         key.Button7.Focus()
         key.Button7.PerformClick()
         Assert.Equal("WRONG", key.lblAnsStatus.Text)
+    End Sub
+
+    <Fact>
+    Public Sub KeyOfAChosenPaperNeedsAFinishedPaper()
+        Dim key = Forms.Form34
+        key.Show()
+        Assert.Equal(0, key.ComboBox8.Items.Count)
+        Assert.Equal("No mock test is finished yet.", Message(Sub() key.Button4.PerformClick()))
+        Assert.True(key.Panel11.Visible)
     End Sub
 End Class

@@ -36,6 +36,16 @@ Public Class StartTests
     End Function
 
     <Fact>
+    Public Sub TrialShowsTheDemoAccountThenTheLogIn()
+        Dim start = Forms.TestPActivation
+        start.Show()
+        start.Button2.PerformClick()
+        Assert.Equal(0, start.Panel4.Controls.GetChildIndex(start.Panel22))
+        Pump(3.5)
+        Assert.Equal(0, start.Panel4.Controls.GetChildIndex(start.Panel23))
+    End Sub
+
+    <Fact>
     Public Sub TrialLogInOpensHomeAndKeepsTheTrialStart()
         Assert.Null(TrialLogIn("demoplace"))
         Assert.True(Forms.Form9.Visible)
