@@ -60,8 +60,7 @@ Public Class Form19
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        TestPActivation.Show()
-        TestPActivation.ShowPanel(TestPActivation.Panel9)
+        TestPActivation.ShowPurchaseChoices()
     End Sub
     Dim timeLeft As Integer
 

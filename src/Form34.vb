@@ -3,10 +3,6 @@ Imports System.Drawing.Printing
 Partial Public Class Form34
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Fills the review display from the hidden bound text boxes of the current row. It runs again
-    ''' after every move, so each branch must reset anything an earlier question may have set.
-    ''' </summary>
     Private Sub Form34_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         AdaptBindings(Me)
         FollowParent(BwowtBindingSource)
@@ -22,18 +18,22 @@ Partial Public Class Form34
             MsgBox("No mock test is finished yet.")
             Return
         End If
-        Me.BwowtTableAdapter.FillBy(Me.CVSVKDataSet.bwowt, Integer.Parse(ComboBox8.SelectedValue))
-        Me.FvhjbfhTableAdapter.FillBy(Me.CVSVKDataSet.fvhjbfh, Integer.Parse(ComboBox8.SelectedValue))
+        Dim paper = Integer.Parse(ComboBox8.SelectedValue)
+        Me.BwowtTableAdapter.FillBy(Me.CVSVKDataSet.bwowt, paper)
+        Me.FvhjbfhTableAdapter.FillBy(Me.CVSVKDataSet.fvhjbfh, paper)
         Panel11.Hide()
         ComboBox4.Focus()
         lblQnNo.Text = VfvevgeTextBox.Text
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        TestPActivation.Show()
-        TestPActivation.ShowPanel(TestPActivation.Panel9)
+        TestPActivation.ShowPurchaseChoices()
     End Sub
 
+    ''' <summary>
+    ''' Fills the review display from the hidden bound text boxes of the current row. It runs again
+    ''' after every move, so each branch must reset anything an earlier question may have set.
+    ''' </summary>
     Private Sub ComboBox4_GotFocus(sender As Object, e As EventArgs) Handles ComboBox4.GotFocus
         ComboBox3.Text = WvmgteTextBox.Text   'hidden text box holding the option id is assigned to combobox3 so that the image assigned to it can come in picture box
         Label37.Text = VfvevgeTextBox.Text    'hidden text box to hold question number(VfvevgeTextBox.Text is assigned to label37 (to repeat that on printout)

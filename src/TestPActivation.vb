@@ -20,10 +20,16 @@ Public Class TestPActivation
     End Sub
 
     ''' <summary>Shows one step of Panel7: Welcome, trial log-in, purchase choices, code, activation.</summary>
-    Friend Sub ShowPanel(ByVal panel As Panel)
+    Private Sub ShowPanel(ByVal panel As Panel)
         For Each stepPanel In {Panel8, Panel4, Panel9, Panel5, Panel14}
             stepPanel.Visible = stepPanel Is panel
         Next
+    End Sub
+
+    ''' <summary>Where the other forms' "Get Full Version" leads.</summary>
+    Friend Sub ShowPurchaseChoices()
+        Me.Show()
+        ShowPanel(Panel9)
     End Sub
 
     ' The trial runs for vevie days from ntwndf, the day of its first log-in.
