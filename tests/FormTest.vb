@@ -57,10 +57,7 @@ Public MustInherit Class FormTest
     End Function
 
     Protected Shared Sub Execute(ByVal sql As String)
-        Using connection = OnlineGPATSoft.CVSVKDataSetTableAdapters.TableAdapter.Open(), command = connection.CreateCommand()
-            command.CommandText = sql
-            command.ExecuteNonQuery()
-        End Using
+        Query(sql)
     End Sub
 
     ''' <summary>Takes the current paper: questions 1 and 2 right, 3 wrong, 4 marked, the rest blank.</summary>
