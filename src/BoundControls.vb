@@ -6,15 +6,21 @@ Friend Module BoundControls
     ''' <summary>
     ''' The forms edit their rows by setting the text of bound controls. Under Mono a binding writes
     ''' that text back to its row only when it updates on every change: moving the position,
-    ''' Validate and EndEdit leave the row as it was. Mono also fails to show a missing picture
-    ''' unless its binding has a picture to show instead, leaves AddNew's new row off the
-    ''' position that the bound controls edit, and leaves the text of the last row in the bound
-    ''' controls when their list is emptied.
+    ''' Validate and EndEdit leave the row as it was. Such a binding must not write back the value
+    ''' it shows a control, as Mono's does, since that marks unchanged rows as changed. Mono also
+    ''' fails to show a missing picture unless its binding has a picture to show instead, leaves
+    ''' AddNew's new row off the position that the bound controls edit, and leaves the text of the
+    ''' last row in the bound controls when their list is emptied.
     ''' </summary>
     Friend Sub AdaptBindings(ByVal parent As Control)
         For Each control As Control In parent.Controls
             For Each binding As Binding In control.DataBindings
                 binding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                ' Format starts showing a value and BindingComplete ends it; Mono raises BindingComplete
+                ' only with the formatting that the designer turns on and Mono's Binding leaves off.
+                binding.FormattingEnabled = True
+                AddHandler binding.Format, Sub(sender, e) CType(sender, Binding).DataSourceUpdateMode = DataSourceUpdateMode.Never
+                AddHandler binding.BindingComplete, Sub(sender, e) CType(sender, Binding).DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
                 If binding.PropertyName = "Image" Then
                     binding.NullValue = New Bitmap(1, 1)
                 End If
@@ -32,6 +38,21 @@ Friend Module BoundControls
             Next
             AdaptBindings(control)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a control that is undocked takes back the bounds the designer gave it, but its
+    ''' window stays where the dock put it; a move away and back moves the window too.
+    ''' </summary>
+    Friend Sub KeepPlaceWhenUndocked(ByVal control As Control)
+        AddHandler control.DockChanged,
+            Sub()
+                If control.Dock = DockStyle.None Then
+                    Dim designed = control.Bounds
+                    control.Left += 1
+                    control.Bounds = designed
+                End If
+            End Sub
     End Sub
 
     ''' <summary>

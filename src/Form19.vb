@@ -57,6 +57,7 @@ Public Class Form19
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Form9.Show()
+        Me.Close()
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click

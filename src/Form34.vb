@@ -6,6 +6,7 @@ Partial Public Class Form34
     Private Sub Form34_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         AdaptBindings(Me)
         FollowParent(BwowtBindingSource)
+        KeepPlaceWhenUndocked(Panel14)
         ' ComboBox8 lists the finished papers.
         Me.AWTGG25nkvbfTableAdapter.FillBy(Me.CVSVKDataSet.AWTGG25nkvbf, "3")
         Me.BOCDTableAdapter.Fill(Me.CVSVKDataSet.BOCD)
@@ -14,11 +15,13 @@ Partial Public Class Form34
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        If ComboBox8.SelectedValue Is Nothing Then
+        ' BAIffTextBox shows the paper chosen in ComboBox8, which shares its binding source; Mono
+        ' clears the combo's own selection when it fills a list of more than one paper.
+        If BAIffTextBox.Text = "" Then
             MsgBox("No mock test is finished yet.")
             Return
         End If
-        Dim paper = Integer.Parse(ComboBox8.SelectedValue)
+        Dim paper = Integer.Parse(BAIffTextBox.Text)
         Me.BwowtTableAdapter.FillBy(Me.CVSVKDataSet.bwowt, paper)
         Me.FvhjbfhTableAdapter.FillBy(Me.CVSVKDataSet.fvhjbfh, paper)
         Panel11.Hide()

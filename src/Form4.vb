@@ -6,6 +6,7 @@ Public Class Form4
 
     Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         AdaptBindings(Me)
+        KeepPlaceWhenUndocked(Panel14)
         ' The paper Main prepared: the current one ("2"), else the first not taken ("1").
         Me.AWTGG25nkvbfTableAdapter.FillBy(Me.CVSVKDataSet.AWTGG25nkvbf, "2")
         If Cnelfcveo516dTextBox.Text <> "2" Then
@@ -16,6 +17,8 @@ Public Class Form4
         timeLeft = 3 * 60 * 60
         lblTime.Text = TimeSpan.FromSeconds(timeLeft).ToString()
         ShowQuestion()
+        ' A radio button that takes the focus is checked, so the exam opens with the focus on NEXT.
+        ActiveControl = Button2
         Timer1.Start()
     End Sub
 

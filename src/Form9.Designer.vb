@@ -32,6 +32,7 @@ Partial Class Form9
         Me.Button1.BackgroundImage = Global.OnlineGPATSoft.My.Resources.Resources.violetBtn
         Me.Button1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button1.ForeColor = System.Drawing.SystemColors.ControlLightLight
         Me.Button1.Location = New System.Drawing.Point(100, 40)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(252, 58)
@@ -44,6 +45,7 @@ Partial Class Form9
         Me.Button2.BackgroundImage = Global.OnlineGPATSoft.My.Resources.Resources.violetBtn
         Me.Button2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button2.ForeColor = System.Drawing.SystemColors.ControlLightLight
         Me.Button2.Location = New System.Drawing.Point(100, 118)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(252, 58)
@@ -56,6 +58,7 @@ Partial Class Form9
         Me.Button3.BackgroundImage = Global.OnlineGPATSoft.My.Resources.Resources.violetBtn
         Me.Button3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button3.ForeColor = System.Drawing.SystemColors.ControlLightLight
         Me.Button3.Location = New System.Drawing.Point(100, 196)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(252, 58)

@@ -28,6 +28,9 @@ Public Class Main
         If TextBox1.Text = "3" Then
             PictureBox1.Image = My.Resources.Resources.TADve
             Button1.Show()
+            ' Mono places a hidden button from where it last stood when Main's scroll bar comes or
+            ' goes, so START is put back in line with EXIT, where the designer has it.
+            Button1.Left = Button2.Left
             Button3.Hide()
         End If
     End Sub

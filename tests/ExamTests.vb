@@ -40,6 +40,7 @@ Public Class ExamTests
         Forms.Main.Button1.Show()
         Forms.Main.Button1.PerformClick()
         Dim exam = Forms.Form4
+        Pump(0.5)
         For question = 1 To 9
             exam.Button2.PerformClick()
         Next
@@ -48,6 +49,9 @@ Public Class ExamTests
         Assert.False(exam.Label10.Visible)
         Assert.Equal("Assertion 10 of mock test 1", exam.Label25.Text)
         Assert.Equal("Reason 10 of mock test 1", exam.Label26.Text)
+        Dim optionA = exam.Panel2.PointToClient(exam.RadioButton1.PointToScreen(Drawing.Point.Empty))
+        Assert.True(New OnlineGPATSoft.Form4().Panel14.Bounds.Contains(optionA))
+        Assert.False(exam.Panel5.Bounds.Contains(optionA))
         exam.Button2.PerformClick()
         Assert.False(exam.Panel5.Visible)
         Assert.True(exam.Label10.Visible)
@@ -67,6 +71,19 @@ Public Class ExamTests
         Assert.Equal("3", Query("SELECT cnelfcveo516d FROM AWTGG25nkvbf WHERE BAIff = '1'"))
         Assert.Equal("2", Query("SELECT cnelfcveo516d FROM AWTGG25nkvbf WHERE BAIff = '2'"))
         Assert.Equal("0:0:40", Query("SELECT FFDf || ':' || tbevfd || ':' || netwb FROM bwowt WHERE vwh18tg = '4'"))
+    End Sub
+
+    <Fact>
+    Public Sub ScoreCardOfALaterPaperKeepsTheEarlierResults()
+        ScoreTheExam()
+        For Each form In Application.OpenForms.OfType(Of Form)().ToList()
+            form.Close()
+        Next
+        ScoreTheExam(2)
+        Assert.Equal(248L, Query("SELECT count(*) FROM fvhjbfh"))
+        Assert.Equal("8|-1|7 8|-1|7", Query("SELECT group_concat(vneq36d || '|' || fqeoeg || '|' || geonvo, ' ') FROM sdbfgt"))
+        Assert.Equal("1:Option A:4:0:0", Query("SELECT CDvbve || ':' || Password || ':' || wtgomgwg || ':' || efo5153gf || ':' || VSVhv FROM fvhjbfh ORDER BY rowid LIMIT 1"))
+        Assert.Equal("3", Query("SELECT cnelfcveo516d FROM AWTGG25nkvbf WHERE BAIff = '2'"))
     End Sub
 
     <Fact>
@@ -99,6 +116,20 @@ Public Class ExamTests
         Pump(3)
         scoreCard.Button2.PerformClick()
         Assert.True(Forms.Form9.Visible)
+        Assert.True(scoreCard.IsDisposed)
+        ' The next paper, left blank, gets a score card of its own.
+        Forms.Form9.Button1.PerformClick()
+        For stepNumber = 1 To 3
+            Forms.Main.Button3.PerformClick()
+        Next
+        Forms.Main.Button1.PerformClick()
+        Assert.Equal("Question 1 of mock test 2", Forms.Form4.Label10.Text)
+        Forms.Form4.Button3.PerformClick()
+        scoreCard = Forms.Form19
+        scoreCard.Button1.PerformClick()
+        Pump(3)
+        Assert.Equal({"0", "0", "0"}, {scoreCard.lblPositiveMarks.Text, scoreCard.lblNegMarks.Text, scoreCard.lblNetMarks.Text})
+        Assert.Equal("3", Query("SELECT cnelfcveo516d FROM AWTGG25nkvbf WHERE BAIff = '2'"))
         scoreCard.Button5.PerformClick()
         Assert.True(Forms.TestPActivation.Visible)
         Assert.True(Forms.TestPActivation.Panel9.Visible)

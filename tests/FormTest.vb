@@ -90,8 +90,8 @@ Public MustInherit Class FormTest
     End Sub
 
     ''' <summary>Takes the current paper as TakeTheExam does and views its score card.</summary>
-    Protected Sub ScoreTheExam()
-        TakeTheExam()
+    Protected Sub ScoreTheExam(Optional ByVal paper As Integer = 1)
+        TakeTheExam(paper)
         Forms.Form19.Button1.PerformClick()
         Pump(3)
     End Sub

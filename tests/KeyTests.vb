@@ -32,10 +32,11 @@ Public Class KeyTests
     <Fact>
     Public Sub KeyOfAChosenPaperShowsTheReviewRemark()
         ScoreTheExam()
+        Execute("UPDATE AWTGG25nkvbf SET cnelfcveo516d = '3' WHERE BAIff = '2'")
         Forms.Form9.Show()
         Forms.Form9.Button2.PerformClick()
         Dim key = Forms.Form34
-        Assert.Equal({"Mock test 1"}, key.ComboBox8.Items.Cast(Of DataRowView)().Select(Function(row) CStr(row("dkeif648erm"))))
+        Assert.Equal({"Mock test 1", "Mock test 2"}, key.ComboBox8.Items.Cast(Of DataRowView)().Select(Function(row) CStr(row("dkeif648erm"))))
         key.Button4.PerformClick()
         Assert.False(key.Panel11.Visible)
         Assert.Equal("1", key.lblQnNo.Text)
@@ -50,6 +51,14 @@ Public Class KeyTests
         key.Button7.Focus()
         key.Button7.PerformClick()
         Assert.Equal("WRONG", key.lblAnsStatus.Text)
+        For question = 4 To 10
+            key.Button2.Focus()
+            key.Button2.PerformClick()
+        Next
+        Assert.Equal("Assertion 10 of mock test 1", key.Label25.Text)
+        Dim optionA = key.Panel2.PointToClient(key.RadioButton1.PointToScreen(Drawing.Point.Empty))
+        Assert.True(New OnlineGPATSoft.Form34().Panel14.Bounds.Contains(optionA))
+        Assert.False(key.Panel5.Bounds.Contains(optionA))
     End Sub
 
     <Fact>
