@@ -1,13 +1,13 @@
 ''' <summary>
-''' Makes data binding work under Mono as the forms expect it to work.
+''' Makes data binding and docking work under Mono as the forms expect them to work.
 ''' </summary>
 Friend Module BoundControls
 
     ''' <summary>
     ''' The forms edit their rows by setting the text of bound controls. Under Mono a binding writes
     ''' that text back to its row only when it updates on every change: moving the position,
-    ''' Validate and EndEdit leave the row as it was. Such a binding must not write back the value
-    ''' it shows a control, as Mono's does, since that marks unchanged rows as changed. Mono also
+    ''' Validate and EndEdit leave the row as it was. Such a binding also writes back each value it
+    ''' shows, which marks rows that nobody changed as changed; it is kept from doing so. Mono also
     ''' fails to show a missing picture unless its binding has a picture to show instead, leaves
     ''' AddNew's new row off the position that the bound controls edit, and leaves the text of the
     ''' last row in the bound controls when their list is emptied.
@@ -16,8 +16,8 @@ Friend Module BoundControls
         For Each control As Control In parent.Controls
             For Each binding As Binding In control.DataBindings
                 binding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
-                ' Format starts showing a value and BindingComplete ends it; Mono raises BindingComplete
-                ' only with the formatting that the designer turns on and Mono's Binding leaves off.
+                ' A value is shown between Format and BindingComplete. Mono raises BindingComplete only
+                ' when formatting is on, as the designer asks and Mono's Binding does not keep.
                 binding.FormattingEnabled = True
                 AddHandler binding.Format, Sub(sender, e) CType(sender, Binding).DataSourceUpdateMode = DataSourceUpdateMode.Never
                 AddHandler binding.BindingComplete, Sub(sender, e) CType(sender, Binding).DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
