@@ -40,7 +40,6 @@ Public Class ExamTests
         Forms.Main.Button1.Show()
         Forms.Main.Button1.PerformClick()
         Dim exam = Forms.Form4
-        Pump(0.5)
         For question = 1 To 9
             exam.Button2.PerformClick()
         Next
