@@ -87,6 +87,7 @@ Public Class Form19
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
+                Return
             End Try
 
         If Cnelfcveo516dTextBox.Text = "2" Then
@@ -119,6 +120,7 @@ Public Class Form19
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
+                Return
             End Try
 
 
@@ -130,6 +132,7 @@ Public Class Form19
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Return
         End Try
 
 

@@ -104,8 +104,8 @@ Partial Public Class Form34
         End If
 
         '........PICTURE BOX gif FILES SHOWING RIGHT, WRONG ,NOT ATTEMPTED
-        '....... BASED ON THE CONDITION IN WHICH ANSWER IS GIVEN (textbox WtgomgwgTextBox IS HOLDING THE VALUE FOR WHICH OPTION IS SELECTED BY USER)
-        'EfO5153gfTextBox HOLDS VALUE OF RIGHT OPTION 
+        '....... BASED ON THE MARKS FORM19 GAVE THE ANSWER (textbox WtgomgwgTextBox HOLDS "4" WHEN IT IS RIGHT, "0" WHEN WRONG)
+        'EfO5153gfTextBox HOLDS "-1" WHEN IT IS WRONG, "0" WHEN RIGHT; BOTH ARE EMPTY WHEN IT IS NOT ATTEMPTED
         If WtgomgwgTextBox.Text = "4" Then
             ' The three status checks are not exclusive. A later match overwrites an earlier one,
             ' so their order decides the result. If none matches, the label and picture keep the
