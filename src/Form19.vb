@@ -75,13 +75,11 @@ Public Class Form19
         
         If timeLeft = 8 Then
 
-            Dim Obj As Integer
-            Dim Obn As Integer
-            Dim NetW As Integer
-            Dim NegM As Integer
-            Dim PosM As Integer
-            Dim BWpW As Integer
-            Dim InSi, i As Integer
+            Dim paper As Integer
+            Dim net As Integer
+            Dim negative As Integer
+            Dim positive As Integer
+            Dim i As Integer
             Try
                 Me.AWTGG25nkvbfTableAdapter.FillBy(Me.CVSVKDataSet.AWTGG25nkvbf, "2")
 
@@ -92,9 +90,9 @@ Public Class Form19
 
         If Cnelfcveo516dTextBox.Text = "2" Then
             Cnelfcveo516dTextBox.Text = "3"
-            ' Obj is read from the current row before the flag is changed and the table refilled,
-            ' since the refill moves the selection.
-            Obj = Integer.Parse(ComboBox7.SelectedValue)
+            ' The paper is read from the current row before the flag is changed and the table
+            ' refilled, since the refill moves the selection.
+            paper = Integer.Parse(ComboBox7.SelectedValue)
 
 
             Me.Validate()
@@ -102,7 +100,7 @@ Public Class Form19
             Me.AWTGG25nkvbfTableAdapter.Update(Me.CVSVKDataSet.AWTGG25nkvbf)
 
             Me.AWTGG25nkvbfTableAdapter.Fill(Me.CVSVKDataSet.AWTGG25nkvbf)
-            ComboBox3.Text = Obj
+            ComboBox3.Text = paper
             ' The last paper has no next one to make current.
             If Me.AWTGG25nkvbfBindingSource.Position < Me.AWTGG25nkvbfBindingSource.Count - 1 Then
                 Me.AWTGG25nkvbfBindingSource.MoveNext()
@@ -124,11 +122,11 @@ Public Class Form19
             End Try
 
 
-            Obj = Integer.Parse(ComboBox7.SelectedValue)
+            paper = Integer.Parse(ComboBox7.SelectedValue)
 
         End If
         Try
-            Me.BwowtTableAdapter.FillBy(Me.CVSVKDataSet.bwowt, Obj)
+            Me.BwowtTableAdapter.FillBy(Me.CVSVKDataSet.bwowt, paper)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -137,25 +135,23 @@ Public Class Form19
 
 
             ' Walks 124 bwowt rows in order; MoveNext at the bottom advances to the next question.
-            For i = "1" To 124
+            For i = 1 To 124
                 ' Integer.Parse throws on empty or non-numeric text, ending the tick before the
                 ' totals are saved.
-                NegM = Integer.Parse(Vneq36dTextBox.Text)
-                NetW = Integer.Parse(FqeoegTextBox.Text)
+                positive = Integer.Parse(Vneq36dTextBox.Text)
+                negative = Integer.Parse(FqeoegTextBox.Text)
 
 
-            Obn = Integer.Parse(GeonvoTextBox.Text)
+            net = Integer.Parse(GeonvoTextBox.Text)
             ' A match adds 4 to positive and net; "0" means blank and scores nothing; any other
             ' answer takes 1 from negative and net. Example: 10 right, 3 wrong and 2 blank,
             ' starting from zero, give 40, -3 and 37.
             If FFDfTextBox.Text = BwnpwnTextBox.Text Then
                 WtgomgwgTextBox.Text = "4"
                 Efo5153gfTextBox.Text = "0"
-                PosM = NegM + 4
                     'compute net positive and negative marks
-                InSi = Obn + 4
-                Vneq36dTextBox.Text = PosM.ToString()
-                GeonvoTextBox.Text = InSi.ToString()
+                Vneq36dTextBox.Text = (positive + 4).ToString()
+                GeonvoTextBox.Text = (net + 4).ToString()
 
             End If
             If Not (FFDfTextBox.Text = BwnpwnTextBox.Text) Then
@@ -165,21 +161,15 @@ Public Class Form19
                 Else
                     WtgomgwgTextBox.Text = "0"
                     Efo5153gfTextBox.Text = "-1"
-                    BWpW = NetW - 1
-                    InSi = Obn - 1
-                        FqeoegTextBox.Text = BWpW.ToString
-                        GeonvoTextBox.Text = InSi.ToString
+                    FqeoegTextBox.Text = (negative - 1).ToString
+                    GeonvoTextBox.Text = (net - 1).ToString
 
                 End If
 
             End If
                 'display marks and code
-            Dim VCD, INDD As Integer
-
-            INDD = Integer.Parse(NetwbTextBox.Text)
             ' Example: netwb 35 at i = 3 gives 5, and netwb is then rewritten as 30.
-            VCD = INDD - (i * 10)
-            VSVhvTextBox.Text = VCD.ToString()
+            VSVhvTextBox.Text = (Integer.Parse(NetwbTextBox.Text) - i * 10).ToString()
 
             ' These copies must run before the fields are reset to "0" below.
             PasswordTextBox.Text = TbevfdTextBox.Text

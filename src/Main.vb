@@ -12,13 +12,9 @@ Public Class Main
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim pictureno As Integer
-        Dim pictureno5 As Integer
         ' TextBox1 holds the instruction step. Steps 1 and 2 change the picture, and step 3 swaps
         ' CONTINUE for START THE EXAM.
-        pictureno = Integer.Parse(TextBox1.Text)
-        pictureno5 = pictureno + 1
-        TextBox1.Text = pictureno5.ToString
+        TextBox1.Text = (Integer.Parse(TextBox1.Text) + 1).ToString
         If TextBox1.Text = "1" Then
             PictureBox1.Image = My.Resources.Resources.CDSC
         End If
@@ -36,8 +32,8 @@ Public Class Main
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim BATTRI As Integer
-        Dim BATTk As Integer
+        Dim paper As Integer
+        Dim question As Integer
         Try
             Me.AWTGG25nkvbfTableAdapter.FillBy(Me.CVSVKDataSet.AWTGG25nkvbf, "2")
         Catch ex As Exception
@@ -48,7 +44,7 @@ Public Class Main
         If Cnelfcveo516dTextBox.Text = "2" Then
             ' ComboBox2 shares that binding source, so SelectedValue is the BAIff value of the
             ' same row.
-            BATTRI = Integer.Parse(ComboBox2.SelectedValue)
+            paper = Integer.Parse(ComboBox2.SelectedValue)
         Else
             Try
                 Me.AWTGG25nkvbfTableAdapter.FillBy(Me.CVSVKDataSet.AWTGG25nkvbf, "1")
@@ -56,7 +52,7 @@ Public Class Main
                 MessageBox.Show(ex.Message)
             End Try
             If Cnelfcveo516dTextBox.Text = "1" Then
-                BATTRI = Integer.Parse(ComboBox2.SelectedValue)
+                paper = Integer.Parse(ComboBox2.SelectedValue)
             Else
                 If Cnelfcveo516dTextBox.Text = "" Then
                     MsgBox("You have completed all the 20 mock tests. If you want to revise you can check each paper at solutions.")
@@ -66,16 +62,16 @@ Public Class Main
 
         If Cnelfcveo516dTextBox.Text <> "" Then
             Try
-                Me.BwowtTableAdapter.FillBy(Me.CVSVKDataSet.bwowt, BATTRI)
+                Me.BwowtTableAdapter.FillBy(Me.CVSVKDataSet.bwowt, paper)
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
             ' Each edit goes through a bound text box into the current bwowt row, then MoveNext
             ' steps to the next row. NetwbTextBox gets ten times the step, so the third row gets
             ' 30.
-            For BATTk = "1" To 124
+            For question = 1 To 124
                 FFDfTextBox.Text = "0"
-                NetwbTextBox.Text = (BATTk * 10)
+                NetwbTextBox.Text = (question * 10)
                 FftiTextBox.Text = "0"
                 TbevfdTextBox.Text = "0"
                 Me.BwowtBindingSource.MoveNext()
