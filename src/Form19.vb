@@ -46,7 +46,7 @@ Public Class Form19
 
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        biebDVvie.Show()
+        LatestPaperKey.Show()
         Me.Hide()
         Me.Close()
     End Sub

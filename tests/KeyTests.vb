@@ -5,7 +5,7 @@ Public Class KeyTests
     Public Sub KeyOfThePaperJustFinishedShowsEachQuestionsResult()
         ScoreTheExam()
         Forms.Form19.Button3.PerformClick()
-        Dim key = Forms.biebDVvie
+        Dim key = Forms.LatestPaperKey
         Assert.True(key.Visible)
         Assert.True(key.Panel11.Visible)
         key.Button4.PerformClick()

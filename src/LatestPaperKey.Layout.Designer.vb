@@ -1,5 +1,5 @@
 Imports System.ComponentModel
-Partial Class biebDVvie
+Partial Class LatestPaperKey
     Inherits System.Windows.Forms.Form
 
     'NOTE: The following procedure is required by the Windows Form Designer
@@ -57,7 +57,7 @@ Partial Class biebDVvie
         Dim SemiOption2Label As System.Windows.Forms.Label
         Dim SemiOption1Label As System.Windows.Forms.Label
         Dim QnPart2Label As System.Windows.Forms.Label
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(biebDVvie))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(LatestPaperKey))
         Me.BOCDBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.CVSVKDataSet = New OnlineGPATSoft.CVSVKDataSet()
         Me.AWTGG25nkvbfBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -2348,7 +2348,7 @@ Partial Class biebDVvie
         '
         Me.Timer1.Interval = 1000
         '
-        'biebDVvie
+        'LatestPaperKey
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -2356,7 +2356,7 @@ Partial Class biebDVvie
         Me.ClientSize = New System.Drawing.Size(818, 509)
         Me.Controls.Add(Me.Panel11)
         Me.Controls.Add(Me.Panel16)
-        Me.Name = "biebDVvie"
+        Me.Name = "LatestPaperKey"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "OnlineGPATSoft"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized

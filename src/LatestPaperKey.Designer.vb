@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class biebDVvie
+Partial Public Class LatestPaperKey
     Inherits System.Windows.Forms.Form
 
     Public Sub New()
@@ -180,5 +180,5 @@ Partial Public Class biebDVvie
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 
-    Dim tl As Integer
+    Dim timeLeft As Integer
 End Class
