@@ -25,14 +25,13 @@ Friend Module BoundControls
                     binding.NullValue = New Bitmap(1, 1)
                 End If
                 Dim source = CType(binding.DataSource, BindingSource)
-                Dim bound = binding
                 AddHandler source.ListChanged,
                     Sub(sender, e)
                         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
                             source.Position = e.NewIndex
                         End If
-                        If source.Count = 0 AndAlso bound.PropertyName = "Text" Then
-                            bound.Control.Text = ""
+                        If source.Count = 0 AndAlso binding.PropertyName = "Text" Then
+                            binding.Control.Text = ""
                         End If
                     End Sub
             Next
